@@ -409,7 +409,7 @@ Public Class Form3
         ' layout.
         ListBox2.Items.Add("Tents" & vbTab & vbTab & vbTab & "($70/day)" & vbTab & vbTab & "x 20")
         ListBox2.Items.Add("Gas Stove " & vbTab & vbTab & "($20/day)" & vbTab & vbTab & "x 20")
-        ListBox2.Items.Add("Gas Tank" & vbTab & vbTab & vbTab & "($40/day)" & vbTab & vbTab & "x 20")
+        ListBox2.Items.Add("Gas Tank" & vbTab & vbTab & "($40/day)" & vbTab & vbTab & "x 20")
         ListBox2.Items.Add("Camping Axe" & vbTab & vbTab & "($10/day)" & vbTab & vbTab & "x 10")
         ListBox2.Items.Add("Inflatable Canoe" & vbTab & vbTab & "($80/day)" & vbTab & vbTab & "x 3")
         ListBox3.Items.Clear()
