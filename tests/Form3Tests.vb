@@ -41,6 +41,11 @@ Public Class Form3Tests
         Return s
     End Function
 
+    ''' <summary>The non-empty tab-separated cells of one row of a list.</summary>
+    Private Function Cells(list As String, index As Integer) As String()
+        Return CStr(C(list).Items(index)).Split(vbTab).Where(Function(p) p <> "").ToArray()
+    End Function
+
     ''' <summary>Runs click; a timer closes the message box it opens. Returns that box's caption.</summary>
     Private Function Message(click As Action) As String
         Dim caption As String = Nothing
@@ -97,8 +102,8 @@ Public Class Form3Tests
         Choose(0, 0)
         C("ComboBox2").SelectedItem = 2
         Rent(3)
-        Dim row() As String = C("ListBox5").Items(0).Split(vbTab)
-        Assert.Equal({"Tents", "($70/day)", "x 2", "$420.00"}, row.Where(Function(p) p <> "").Take(4))
+        Dim row() As String = Cells("ListBox5", 0)
+        Assert.Equal({"Tents", "($70/day)", "x 2", "$420.00"}, row.Take(4))
         Dim range() As String = row.Last().Split({" ~ "}, StringSplitOptions.None)
         Assert.StartsWith(CStr(Today), range(0))
         Assert.StartsWith(CStr(Today.AddDays(3)), range(1))
@@ -130,7 +135,7 @@ Public Class Form3Tests
         Choose(2, 1)
         C("ComboBox2").SelectedItem = 3
         C("Button3").PerformClick()
-        Assert.Equal({"Hooks", "($5/day)", "x 3", "$15.00"}, CStr(C("ListBox6").Items(0)).Split(vbTab).Select(Function(p) p.Trim()).Where(Function(p) p <> ""))
+        Assert.Equal({"Hooks", "($5/day)", "x 3", "$15.00"}, Cells("ListBox6", 0))
         Assert.EndsWith("x 12", C("ListBox4").Items(1))
         Assert.Equal("$15.00", C("Label16").Text)
     End Sub
