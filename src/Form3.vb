@@ -164,26 +164,27 @@ Public Class Form3
         Dim sum As Integer
         Dim qty As Integer = 0
         date1 = DateTimePicker1.Value.Date
-        ' The current clock time passes through Label13 and is appended to both date strings, so
-        ' the range shows the same time on each end. Label13 is then emptied and only refilled
-        ' with Total after a successful rent.
+        ' The current clock time passes through Label13 and is appended after a space to both date
+        ' strings, so the range shows the same time on each end. Label13 then shows Total again,
+        ' or stays empty while Total is 0, and a successful rent refreshes it.
         Label13.Text = TimeOfDay
-        date1 += Label13.Text
+        date1 += " " & Label13.Text
         date2 = DateTimePicker2.Value.Date
-        date2 += Label13.Text
+        date2 += " " & Label13.Text
         dates = date1 & " ~ " & date2
         Label13.Text = ""
+        If Total <> 0 Then Label13.Text = FormatCurrency(Total, , , , )
         If ComboBox1.SelectedIndex <> -1 Then
             'Make sure the user selected a kind of equipment, if not, oreminds him to select
-            If ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    " Then
+            If (ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    ") AndAlso IsNumeric(ComboBox2.Text) AndAlso CInt(ComboBox2.Text) > 0 Then
                 'Make sure the user selected the number of goods, if not, reminds him to select
                 numdays = DateTimePicker2.Value.Date.Subtract(DateTimePicker1.Value.Date).TotalDays
                 ' Both dates are taken at midnight, so numdays counts whole days: the 1st to the
                 ' 4th gives 3. An end date equal to the start gives 0 and is refused.
                 If numdays > 0 Then
                     ' Buy comes from the combo's text, so a typed number is accepted as well as a
-                    ' picked one. Text that is not a number throws InvalidCastException at this
-                    ' conversion.
+                    ' picked one. Text that is not a number above 0 was refused with the quantity
+                    ' message above.
                     Dim Buy As Integer = ComboBox2.Text
                     Select Case ComboBox1.SelectedIndex
                         Case 0
@@ -295,7 +296,7 @@ Public Class Form3
         Dim sum As Integer
         Dim qty As Integer = 0
         If ComboBox1.SelectedIndex <> -1 Then
-            If ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    " Then
+            If (ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    ") AndAlso IsNumeric(ComboBox2.Text) AndAlso CInt(ComboBox2.Text) > 0 Then
                 Dim Buy As Integer = ComboBox2.Text
                 Select Case ComboBox1.SelectedIndex
                     Case 0

@@ -127,6 +127,10 @@ Public Class Form3Tests
         Choose(0, 4)
         C("ComboBox2").Text = "4"
         Assert.NotNull(Message(Sub() Rent(3)))
+        For Each typed As String In {"-2", "0", "abc", ""}
+            C("ComboBox2").Text = typed
+            Assert.Equal("Warning Message", Message(Sub() Rent(3)))
+        Next
         Assert.Equal(before, State())
     End Sub
 
@@ -149,6 +153,10 @@ Public Class Form3Tests
         Choose(2, 1)
         C("ComboBox2").Text = "16"
         Assert.NotNull(Message(Sub() C("Button3").PerformClick()))
+        For Each typed As String In {"-2", "0", "abc", ""}
+            C("ComboBox2").Text = typed
+            Assert.Equal("Warning Message", Message(Sub() C("Button3").PerformClick()))
+        Next
         Assert.Equal(before, State())
     End Sub
 
