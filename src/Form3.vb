@@ -182,10 +182,10 @@ Public Class Form3
                 ' Both dates are taken at midnight, so numdays counts whole days: the 1st to the
                 ' 4th gives 3. An end date equal to the start gives 0 and is refused.
                 If numdays > 0 Then
-                    ' Buy comes from the combo's text, so a typed number is accepted as well as a
-                    ' picked one. Text that is not a number above 0 was refused with the quantity
-                    ' message above.
-                    Dim Buy As Integer = ComboBox2.Text
+                    ' The quantity comes from the combo's text, so a typed number is accepted as
+                    ' well as a picked one. Text that is not a number above 0 was refused with the
+                    ' quantity message above.
+                    Dim quantity As Integer = ComboBox2.Text
                     Select Case ComboBox1.SelectedIndex
                         Case 0
                             ' Only the row equal to SelectedIndex is processed, so each click
@@ -193,10 +193,10 @@ Public Class Form3
                             ' and no message appears.
                             For n As Integer = 0 To ListBox2.Items.Count - 1
                                 If ListBox2.SelectedIndex = n Then
-                                    If Buy <= q1(n) Then
-                                        sum += p1(n) * Buy
+                                    If quantity <= q1(n) Then
+                                        sum += p1(n) * quantity
                                         'p1 is the price of goods, q1 is the quantity of goods
-                                        q1(n) -= Buy
+                                        q1(n) -= quantity
                                         'Minus the total quanlitey the user rented from stock
                                         ListBox2.Items.RemoveAt(n)
                                         'Refresh it
@@ -205,7 +205,7 @@ Public Class Form3
                                         ' it again runs ListBox2_SelectedIndexChanged, so
                                         ' ComboBox2 then offers only 1 up to the reduced stock.
                                         ListBox2.SelectedIndex = n
-                                        qty += Buy
+                                        qty += quantity
                                         ' Days are applied after the stock update. For example, 2
                                         ' tents at $70 for 3 days gives 70 * 2 * 3 = 420.
                                         sum *= numdays
@@ -226,17 +226,17 @@ Public Class Form3
                         Case 1
                             For n As Integer = 0 To ListBox3.Items.Count - 1
                                 If ListBox3.SelectedIndex = n Then
-                                    If Buy <= q2(n) Then
-                                        sum += p2(n) * Buy
+                                    If quantity <= q2(n) Then
+                                        sum += p2(n) * quantity
                                         'p2 is the price of goods, q2 is the quantity of goods
-                                        q2(n) -= Buy
+                                        q2(n) -= quantity
                                         'Minus the total quanlitey the user rented from stock
                                         ListBox3.Items.RemoveAt(n)
                                         ListBox3.Items.Insert(n, n2(n) & "x " & q2(n))
                                         ' Re-selecting the row refills ComboBox2 from the new q2
                                         ' count, the same as in the camping branch.
                                         ListBox3.SelectedIndex = n
-                                        qty += Buy
+                                        qty += quantity
                                         sum *= numdays
                                         'sum = price*quantities*number of days
                                         ListBox5.Items.Insert(ListBox5.Items.Count, n2(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
@@ -252,17 +252,17 @@ Public Class Form3
                         Case 2
                             For n As Integer = 0 To ListBox4.Items.Count - 1
                                 If ListBox4.SelectedIndex = n Then
-                                    If Buy <= q3(n) Then
-                                        sum += p3(n) * Buy
+                                    If quantity <= q3(n) Then
+                                        sum += p3(n) * quantity
                                         'p3 is the price of goods, q3 is the quantity of goods
-                                        q3(n) -= Buy
+                                        q3(n) -= quantity
                                         'Minus the total quanlitey the user rented from stock
                                         ListBox4.Items.RemoveAt(n)
                                         ListBox4.Items.Insert(n, n3(n) & "x " & q3(n))
                                         ' Re-selecting the row refills ComboBox2 from the new q3
                                         ' count.
                                         ListBox4.SelectedIndex = n
-                                        qty += Buy
+                                        qty += quantity
                                         sum *= numdays
                                         'sum = price*quantities*number of days
                                         ListBox5.Items.Insert(ListBox5.Items.Count, n3(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
@@ -297,19 +297,19 @@ Public Class Form3
         Dim qty As Integer = 0
         If ComboBox1.SelectedIndex <> -1 Then
             If (ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    ") AndAlso IsNumeric(ComboBox2.Text) AndAlso CInt(ComboBox2.Text) > 0 Then
-                Dim Buy As Integer = ComboBox2.Text
+                Dim quantity As Integer = ComboBox2.Text
                 Select Case ComboBox1.SelectedIndex
                     Case 0
                         For n As Integer = 0 To ListBox2.Items.Count - 1
                             If ListBox2.SelectedIndex = n Then
-                                If Buy <= q1(n) Then
-                                    sum += p1(n) * Buy
+                                If quantity <= q1(n) Then
+                                    sum += p1(n) * quantity
                                     'p1 is the price of goods, q1 is the quantity of goods
-                                    q1(n) -= Buy
+                                    q1(n) -= quantity
                                     ListBox2.Items.RemoveAt(n)
                                     ListBox2.Items.Insert(n, n1(n) & "x " & q1(n))
                                     ListBox2.SelectedIndex = n
-                                    qty += Buy
+                                    qty += quantity
                                     ListBox6.Items.Insert(ListBox6.Items.Count, n1(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
                                     'Put the information into listbox6, buy list. Such equipment, quantities and price
                                     Total2 += sum
@@ -322,13 +322,13 @@ Public Class Form3
                     Case 1
                         For n As Integer = 0 To ListBox3.Items.Count - 1
                             If ListBox3.SelectedIndex = n Then
-                                If Buy <= q2(n) Then
-                                    sum += p2(n) * Buy
-                                    q2(n) -= Buy
+                                If quantity <= q2(n) Then
+                                    sum += p2(n) * quantity
+                                    q2(n) -= quantity
                                     ListBox3.Items.RemoveAt(n)
                                     ListBox3.Items.Insert(n, n2(n) & "x " & q2(n))
                                     ListBox3.SelectedIndex = n
-                                    qty += Buy
+                                    qty += quantity
                                     ListBox6.Items.Insert(ListBox6.Items.Count, n2(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
                                     Total2 += sum
                                     Label16.Text = FormatCurrency(Total2, , , , )
@@ -341,13 +341,13 @@ Public Class Form3
                     Case 2
                         For n As Integer = 0 To ListBox4.Items.Count - 1
                             If ListBox4.SelectedIndex = n Then
-                                If Buy <= q3(n) Then
-                                    sum += p3(n) * Buy
-                                    q3(n) -= Buy
+                                If quantity <= q3(n) Then
+                                    sum += p3(n) * quantity
+                                    q3(n) -= quantity
                                     ListBox4.Items.RemoveAt(n)
                                     ListBox4.Items.Insert(n, n3(n) & "x " & q3(n))
                                     ListBox4.SelectedIndex = n
-                                    qty += Buy
+                                    qty += quantity
                                     ListBox6.Items.Insert(ListBox6.Items.Count, n3(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
                                     Total2 += sum
                                     Label16.Text = FormatCurrency(Total2, , , , )
