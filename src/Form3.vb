@@ -162,7 +162,6 @@ Public Class Form3
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim sum As Integer
-        Dim qty As Integer = 0
         date1 = DateTimePicker1.Value.Date
         ' The current clock time passes through Label13 and is appended after a space to both date
         ' strings, so the range shows the same time on each end. Label13 then shows Total again,
@@ -205,12 +204,11 @@ Public Class Form3
                                         ' it again runs ListBox2_SelectedIndexChanged, so
                                         ' ComboBox2 then offers only 1 up to the reduced stock.
                                         ListBox2.SelectedIndex = n
-                                        qty += quantity
                                         ' Days are applied after the stock update. For example, 2
                                         ' tents at $70 for 3 days gives 70 * 2 * 3 = 420.
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n1(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
                                         'Add the total
@@ -236,10 +234,9 @@ Public Class Form3
                                         ' Re-selecting the row refills ComboBox2 from the new q2
                                         ' count, the same as in the camping branch.
                                         ListBox3.SelectedIndex = n
-                                        qty += quantity
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n2(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
                                         Label13.Text = FormatCurrency(Total, , , , )
@@ -262,10 +259,9 @@ Public Class Form3
                                         ' Re-selecting the row refills ComboBox2 from the new q3
                                         ' count.
                                         ListBox4.SelectedIndex = n
-                                        qty += quantity
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n3(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
                                         Label13.Text = FormatCurrency(Total, , , , )
@@ -294,7 +290,6 @@ Public Class Form3
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         'Do not need the rent period to buy goods
         Dim sum As Integer
-        Dim qty As Integer = 0
         If ComboBox1.SelectedIndex <> -1 Then
             If (ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    ") AndAlso IsNumeric(ComboBox2.Text) AndAlso CInt(ComboBox2.Text) > 0 Then
                 Dim quantity As Integer = ComboBox2.Text
@@ -309,8 +304,7 @@ Public Class Form3
                                     ListBox2.Items.RemoveAt(n)
                                     ListBox2.Items.Insert(n, n1(n) & "x " & q1(n))
                                     ListBox2.SelectedIndex = n
-                                    qty += quantity
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n1(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
                                     'Put the information into listbox6, buy list. Such equipment, quantities and price
                                     Total2 += sum
                                     Label16.Text = FormatCurrency(Total2, , , , )
@@ -328,8 +322,7 @@ Public Class Form3
                                     ListBox3.Items.RemoveAt(n)
                                     ListBox3.Items.Insert(n, n2(n) & "x " & q2(n))
                                     ListBox3.SelectedIndex = n
-                                    qty += quantity
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n2(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
                                     Total2 += sum
                                     Label16.Text = FormatCurrency(Total2, , , , )
                                 Else
@@ -347,8 +340,7 @@ Public Class Form3
                                     ListBox4.Items.RemoveAt(n)
                                     ListBox4.Items.Insert(n, n3(n) & "x " & q3(n))
                                     ListBox4.SelectedIndex = n
-                                    qty += quantity
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n3(n) & "x " & qty & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
                                     Total2 += sum
                                     Label16.Text = FormatCurrency(Total2, , , , )
                                 Else
