@@ -172,7 +172,7 @@ Public Class Form3
         date2 += " " & Label13.Text
         dates = date1 & " ~ " & date2
         Label13.Text = ""
-        If Total <> 0 Then Label13.Text = FormatCurrency(Total, , , , )
+        If Total <> 0 Then Label13.Text = FormatCurrency(Total)
         If ComboBox1.SelectedIndex <> -1 Then
             'Make sure the user selected a kind of equipment, if not, oreminds him to select
             If (ComboBox2.SelectedIndex <> -1 Or ComboBox2.Text <> "    -    ") AndAlso IsNumeric(ComboBox2.Text) AndAlso CInt(ComboBox2.Text) > 0 Then
@@ -208,11 +208,11 @@ Public Class Form3
                                         ' tents at $70 for 3 days gives 70 * 2 * 3 = 420.
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
                                         'Add the total
-                                        Label13.Text = FormatCurrency(Total, , , , )
+                                        Label13.Text = FormatCurrency(Total)
                                     Else
                                         ' Reached for a typed quantity above stock. Stock, lists
                                         ' and Total stay unchanged.
@@ -236,10 +236,10 @@ Public Class Form3
                                         ListBox3.SelectedIndex = n
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
-                                        Label13.Text = FormatCurrency(Total, , , , )
+                                        Label13.Text = FormatCurrency(Total)
                                     Else
                                         MsgBox("Not enough quantity!!")
                                     End If
@@ -261,10 +261,10 @@ Public Class Form3
                                         ListBox4.SelectedIndex = n
                                         sum *= numdays
                                         'sum = price*quantities*number of days
-                                        ListBox5.Items.Insert(ListBox5.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ) & vbTab & dates)
+                                        ListBox5.Items.Insert(ListBox5.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum) & vbTab & dates)
                                         'Put the information into listbox5, rent list. Such equipment , quantities, price and dates
                                         Total += sum
-                                        Label13.Text = FormatCurrency(Total, , , , )
+                                        Label13.Text = FormatCurrency(Total)
                                     Else
                                         MsgBox("Not enough quantity!!")
                                     End If
@@ -304,10 +304,10 @@ Public Class Form3
                                     ListBox2.Items.RemoveAt(n)
                                     ListBox2.Items.Insert(n, n1(n) & "x " & q1(n))
                                     ListBox2.SelectedIndex = n
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n1(n) & "x " & quantity & vbTab & FormatCurrency(sum))
                                     'Put the information into listbox6, buy list. Such equipment, quantities and price
                                     Total2 += sum
-                                    Label16.Text = FormatCurrency(Total2, , , , )
+                                    Label16.Text = FormatCurrency(Total2)
                                 Else
                                     MsgBox("Not enough quantity!!")
                                 End If
@@ -322,9 +322,9 @@ Public Class Form3
                                     ListBox3.Items.RemoveAt(n)
                                     ListBox3.Items.Insert(n, n2(n) & "x " & q2(n))
                                     ListBox3.SelectedIndex = n
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n2(n) & "x " & quantity & vbTab & FormatCurrency(sum))
                                     Total2 += sum
-                                    Label16.Text = FormatCurrency(Total2, , , , )
+                                    Label16.Text = FormatCurrency(Total2)
                                 Else
                                     MsgBox("Not enough quantity!!")
                                 End If
@@ -340,9 +340,9 @@ Public Class Form3
                                     ListBox4.Items.RemoveAt(n)
                                     ListBox4.Items.Insert(n, n3(n) & "x " & q3(n))
                                     ListBox4.SelectedIndex = n
-                                    ListBox6.Items.Insert(ListBox6.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum, , , , ))
+                                    ListBox6.Items.Insert(ListBox6.Items.Count, n3(n) & "x " & quantity & vbTab & FormatCurrency(sum))
                                     Total2 += sum
-                                    Label16.Text = FormatCurrency(Total2, , , , )
+                                    Label16.Text = FormatCurrency(Total2)
                                 Else
                                     MsgBox("Not enough quantity!!")
                                 End If
